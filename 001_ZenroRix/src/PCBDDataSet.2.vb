@@ -1,0 +1,7 @@
+Partial Class PCBDDataSet
+
+    Partial Class OPERARIDataTable
+
+    End Class
+
+End Class
