@@ -33,7 +33,7 @@ Public Class Instaladors
             ' Position is 1-based and shows 0 with no installers, so the workers are not reloaded
             ' then.
             If INSTALADORBindingNavigator.PositionItem.Text > 0 Then
-                OPERARITableAdapter.SelectOper(Me.PCBDDataSet.OPERARI, INSTALADORBindingNavigator.PositionItem.Text)
+                OPERARITableAdapter.SelectOper(Me.PCBDDataSet.OPERARI, INSTALADORBindingSource.Current("idInstal"))
                 OPERARIDataGridView.Refresh()
             End If
         Catch ex As Exception

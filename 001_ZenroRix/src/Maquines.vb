@@ -29,8 +29,8 @@ Public Class Maquines
     End Sub
 
     Private Sub Maquines_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        CarregaTot()
         fescombos()
+        CarregaTot()
 
     End Sub
 

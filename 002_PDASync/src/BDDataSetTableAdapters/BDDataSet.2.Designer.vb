@@ -109,8 +109,8 @@ Namespace BDDataSetTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT     LINIARUTA.idvisita AS H, CLIENT.nom AS Nom, CLIENT.cognoms AS Cognoms, MAQ"& _ 
                 "UINA.model AS Model, LINIARUTA.acabat, CLIENT.idClient, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      MAQUINA.idMaquina"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "FROM         CLIENT, LINIARUTA, MAQUINA"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE     CLIENT.idClient = LINIARUTA.idClient AND CLIENT.idClient = MAQUINA.idClie"& _ 
-                "nt AND (LINIARUTA.idRuta = @idRuta)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY H"
+                "FROM         CLIENT, LINIARUTA, MAQUINA"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE     CLIENT.idClient = LINIARUTA.idClient AND LINIARUTA.idMaquina = MAQUINA.idMaqui"& _ 
+                "na AND (LINIARUTA.idRuta = @idRuta)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY H"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@idRuta"
