@@ -518,7 +518,7 @@ Partial Class LiniaRuta
         '
         'AcabatCheckBox
         '
-        Me.AcabatCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.LINIARUTABindingSource, "acabat", True))
+        Me.AcabatCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.LINIARUTABindingSource, "acabat", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.AcabatCheckBox.Enabled = False
         Me.AcabatCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AcabatCheckBox.Location = New System.Drawing.Point(741, 283)
@@ -537,7 +537,7 @@ Partial Class LiniaRuta
         '
         'ImatgePictureBox
         '
-        Me.ImatgePictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.LINIARUTABindingSource, "imatge", True))
+        Me.ImatgePictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.LINIARUTABindingSource, "imatge", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, New System.Drawing.Bitmap(1, 1)))
         Me.ImatgePictureBox.Location = New System.Drawing.Point(660, 89)
         Me.ImatgePictureBox.Name = "ImatgePictureBox"
         Me.ImatgePictureBox.Size = New System.Drawing.Size(120, 160)
