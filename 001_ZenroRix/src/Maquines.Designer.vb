@@ -475,7 +475,7 @@ Partial Class Maquines
         '
         'CincanysCheckBox
         '
-        Me.CincanysCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MAQUINABindingSource, "cincanys", True))
+        Me.CincanysCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MAQUINABindingSource, "cincanys", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.CincanysCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CincanysCheckBox.Location = New System.Drawing.Point(650, 88)
         Me.CincanysCheckBox.Name = "CincanysCheckBox"
@@ -484,7 +484,7 @@ Partial Class Maquines
         '
         'GarantiaCheckBox
         '
-        Me.GarantiaCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MAQUINABindingSource, "garantia", True))
+        Me.GarantiaCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MAQUINABindingSource, "garantia", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.GarantiaCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GarantiaCheckBox.Location = New System.Drawing.Point(650, 56)
         Me.GarantiaCheckBox.Name = "GarantiaCheckBox"
@@ -493,7 +493,7 @@ Partial Class Maquines
         '
         'DatamantDateTimePicker
         '
-        Me.DatamantDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MAQUINABindingSource, "datamant", True))
+        Me.DatamantDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MAQUINABindingSource, "datamant", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.DateTime.Today))
         Me.DatamantDateTimePicker.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DatamantDateTimePicker.Location = New System.Drawing.Point(204, 155)
         Me.DatamantDateTimePicker.MaxDate = New Date(2100, 12, 31, 0, 0, 0, 0)

@@ -137,7 +137,7 @@ Partial Class Rutes
         '
         'DataDateTimePicker
         '
-        Me.DataDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.RUTABindingSource, "data", True))
+        Me.DataDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.RUTABindingSource, "data", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.DateTime.Today))
         Me.DataDateTimePicker.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DataDateTimePicker.Location = New System.Drawing.Point(312, 107)
         Me.DataDateTimePicker.Name = "DataDateTimePicker"
