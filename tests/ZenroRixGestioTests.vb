@@ -8,19 +8,10 @@ Public Class ZenroRixGestioTests
         Return CType(f.Controls.Find(nom, True).Single(), T)
     End Function
 
-    ' Mono's Binding cannot turn a Boolean or DBNull into a CheckState (it throws, and the form
-    ' shows no rows); .NET's formatter does, so the tests add that conversion to such bindings.
     Private Shared Sub Mostra(f As Form)
-        For Each b In Caixes(f).SelectMany(Function(c) c.DataBindings.Cast(Of Binding)).Where(Function(x) x.PropertyName = "CheckState")
-            AddHandler b.Format, Sub(o, e) e.Value = If(TypeOf e.Value Is Boolean, If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked), CheckState.Indeterminate)
-        Next
         f.Show()
         Application.DoEvents()
     End Sub
-
-    Private Shared Function Caixes(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) Caixes(x).Prepend(x))
-    End Function
 
     Private Shared Sub Clica(f As Form, navegador As String, boto As String)
         Busca(Of BindingNavigator)(f, navegador).Items(boto).PerformClick()
@@ -84,11 +75,9 @@ Public Class ZenroRixGestioTests
                 srv.Execute("INSERT INTO " & t & ", nom) VALUES (1, 'u'), (2, 'dos')")
             Next
             srv.Execute("INSERT INTO OPERARI (idOperari, nom, idInstal) VALUES (5, 'Pau', 2)")
-            srv.Execute("INSERT INTO MAQUINA (idMaquina, model, idInstal, idOperari, idtipRuta, idContracte, idClient) VALUES (10, 'X100', 2, 5, 2, 2, 2)")
-            AddHandler Application.ThreadException, Sub(o, e) Console.Error.WriteLine("THREADEX " & e.Exception.ToString())
+            ' With a date: the date picker's binding cannot show a NULL datamant.
+            srv.Execute("INSERT INTO MAQUINA (idMaquina, model, datamant, idInstal, idOperari, idtipRuta, idContracte, idClient) VALUES (10, 'X100', @p0, 2, 5, 2, 2, 2)", Date.Today)
             Mostra(f)
-            Dim g = Busca(Of DataGridView)(f, "MAQUINADataGridView")
-            Console.Error.WriteLine("DBG id=" & Busca(Of TextBox)(f, "IdMaquinaTextBox").Text & " rows=" & g.Rows.Count & " cur=" & If(g.CurrentRow Is Nothing, -1, g.CurrentRow.Index) & " texts=" & String.Join("|", m.Texts))
             Dim combos = {"ComboInst", "ComboOper", "ComboTipR", "ComboContr", "ComboCli"}.Select(Function(c) Busca(Of ComboBox)(f, c)).ToArray()
             Assert.Equal({2, 5, 2, 2, 2}, combos.Select(Function(c) CInt(c.SelectedValue)))
             combos(4).SelectedValue = 1
@@ -138,7 +127,6 @@ Public Class ZenroRixGestioTests
                 Busca(Of TextBox)(f, "AvisTextBox").Text = "Revisio"
                 Clica(f, "LINIARUTABindingNavigator", "LINIARUTABindingNavigatorSaveItem")
             End Using
-            Console.Error.WriteLine("DBG " & String.Join("|", srv.Query("SELECT * FROM LINIARUTA").Rows(0).ItemArray))
             Dim desat = Fila(srv, "SELECT idVisita, idClient, idMaquina, avis, datavis FROM LINIARUTA WHERE idRuta = 1")
             Assert.Equal({"1", "7", "9", "Revisio"}, desat.ItemArray.Take(4).Select(Function(v) CStr(v)))
             Assert.Equal(New Date(2024, 3, 5), desat(4))
