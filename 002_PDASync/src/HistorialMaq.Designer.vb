@@ -40,6 +40,7 @@ Partial Class HistorialMaq
         '
         Me.GridHistorial.Location = New System.Drawing.Point(3, 28)
         Me.GridHistorial.Name = "GridHistorial"
+        Me.GridHistorial.ReadOnly = True
         Me.GridHistorial.RowHeadersVisible = False
         Me.GridHistorial.Size = New System.Drawing.Size(234, 156)
         Me.GridHistorial.TabIndex = 1
@@ -57,19 +58,19 @@ Partial Class HistorialMaq
         Me.ColData.Format = "d"
         Me.ColData.HeaderText = "Data"
         Me.ColData.MappingName = "data"
-        Me.ColData.Width = 65
+        Me.ColData.Width = 68
         '
         'ColTecnic
         '
         Me.ColTecnic.HeaderText = "Tècnic"
         Me.ColTecnic.MappingName = "tecnic"
-        Me.ColTecnic.Width = 75
+        Me.ColTecnic.Width = 70
         '
         'ColAvis
         '
         Me.ColAvis.HeaderText = "Avís"
         Me.ColAvis.MappingName = "avis"
-        Me.ColAvis.Width = 90
+        Me.ColAvis.Width = 70
         '
         'Veure
         '

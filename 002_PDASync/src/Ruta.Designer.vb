@@ -57,6 +57,7 @@ Partial Class Ruta
         '
         Me.GridLinies.Location = New System.Drawing.Point(3, 52)
         Me.GridLinies.Name = "GridLinies"
+        Me.GridLinies.ReadOnly = True
         Me.GridLinies.RowHeadersVisible = False
         Me.GridLinies.Size = New System.Drawing.Size(234, 132)
         Me.GridLinies.TabIndex = 2
@@ -80,13 +81,13 @@ Partial Class Ruta
         '
         Me.ColClient.HeaderText = "Client"
         Me.ColClient.MappingName = "Client"
-        Me.ColClient.Width = 85
+        Me.ColClient.Width = 75
         '
         'ColModel
         '
         Me.ColModel.HeaderText = "Màquina"
         Me.ColModel.MappingName = "Model"
-        Me.ColModel.Width = 65
+        Me.ColModel.Width = 55
         '
         'ColAcabat
         '
