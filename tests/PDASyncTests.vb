@@ -89,13 +89,8 @@ Public Class PDASyncTests
     ' Ruta from the menu, line index i of route 3, Obrir.
     Private Shared Function ObreLinia(i As Integer) As liniaRuta
         Dim ruta As New Ruta
-        Dim dbg As New MsgBoxCloser()
         ruta.ObreForm()
         Control(Of ComboBox)(ruta, "LRutes").SelectedValue = 3
-        Dim g = Control(Of DataGrid)(ruta, "GridLinies")
-        Threading.Thread.Sleep(300) : Application.DoEvents()
-        File.AppendAllText("/tmp/w8/dbg3.txt", "ds=" & (g.DataSource Is Nothing) & " texts=" & String.Join("|", dbg.Texts) & vbLf)
-        dbg.Dispose()
         Control(Of DataGrid)(ruta, "GridLinies").CurrentRowIndex = i
         Control(Of Button)(ruta, "Obrir").PerformClick()
         ruta.Close()
