@@ -15,6 +15,8 @@ Public Class TestServer
     Private ReadOnly servidor As New SqlServer.TdsServer(1433, fitxer)
 
     Public Sub New()
+        ' A pool whose last open failed (no server) keeps throwing that error for a while.
+        SqlConnection.ClearAllPools()
         servidor.Start()
     End Sub
 
