@@ -73,7 +73,7 @@ Public Class PDASyncTests
     End Sub
 
     ' Config again (its list now holds the technicians): technician 7, Gravar, then Sync local.
-    Private Shared Function SyncTecnic7() As List(Of String)
+    Private Shared Sub SyncTecnic7()
         Using m As New MsgBoxCloser()
             Dim config As New Config
             config.Show()
@@ -82,9 +82,9 @@ Public Class PDASyncTests
             Dim sync = Oberta(Of Sync)()
             Control(Of Button)(sync, "SyncL").PerformClick()
             sync.Close()
-            Return m.Texts
+            Assert.Equal({"Usuari actualitzat", "Dades Sincronitzades!"}, m.Texts)
         End Using
-    End Function
+    End Sub
 
     ' Ruta from the menu, line index i of route 3, Obrir.
     Private Shared Function ObreLinia(i As Integer) As liniaRuta
@@ -135,7 +135,7 @@ Public Class PDASyncTests
     <Fact>
     Public Sub Sync_baixa_la_ruta_del_tecnic()
         SyncInicial()
-        Assert.Equal({"Usuari actualitzat", "Dades Sincronitzades!"}, SyncTecnic7())
+        SyncTecnic7()
         ' PARAMETRES stays: it holds the PDA's technician.
         Assert.Equal("7", New BDDataSetTableAdapters.PARAMETRESTableAdapter().RetornParam(2)(0).valor)
         ' One client with two machines on route 3.
@@ -205,6 +205,11 @@ Public Class PDASyncTests
         Using b As New Bitmap(8, 6)
             b.Save(triada, Imaging.ImageFormat.Png)
         End Using
+
+        ' Mono's file dialog can deadlock when Open is clicked while it makes thumbnails of the
+        ' images in its folder (the device's \My Documents); an earlier test may have left one there.
+        Directory.CreateDirectory("/My Documents")
+        File.Delete("/My Documents/imatge.jpg")
 
         Using m As New MsgBoxCloser()
             Dim linia = ObreLinia(0)
