@@ -91,6 +91,8 @@ Public Class PDASyncTests
         Dim ruta As New Ruta
         ruta.ObreForm()
         Control(Of ComboBox)(ruta, "LRutes").SelectedValue = 3
+        ' The user picks a line on the grid as drawn: its layout and rows come from queued messages.
+        Application.DoEvents()
         Control(Of DataGrid)(ruta, "GridLinies").CurrentRowIndex = i
         Control(Of Button)(ruta, "Obrir").PerformClick()
         ruta.Close()
