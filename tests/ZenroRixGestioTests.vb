@@ -67,7 +67,7 @@ Public Class ZenroRixGestioTests
     End Sub
 
     ' Two of each, and the machine has the second ones: the combos must show its own values on
-    ' opening, not the first of each list, and save what they show.
+    ' opening, not the first of each list, and save what they show, as often as the user saves.
     <Fact>
     Public Sub Maquines_mostra_i_desa_els_valors_dels_combos()
         Using srv As New TestServer(), f As New Maquines(), m As New MsgBoxCloser()
@@ -84,6 +84,13 @@ Public Class ZenroRixGestioTests
             Clica(f, "MAQUINABindingNavigator", "MAQUINABindingNavigatorSaveItem")
             Dim desat = Fila(srv, "SELECT idInstal, idOperari, idtipRuta, idContracte, idClient FROM MAQUINA")
             Assert.Equal({2, 5, 2, 2, 1}, desat.ItemArray.Select(Function(v) CInt(v)))
+            Dim model = Busca(Of TextBox)(f, "ModelTextBox")
+            model.Focus()
+            model.Text = "X100 Eco"
+            f.SelectNextControl(model, True, True, True, True)
+            Clica(f, "MAQUINABindingNavigator", "MAQUINABindingNavigatorSaveItem")
+            desat = Fila(srv, "SELECT model, idInstal, idOperari, idtipRuta, idContracte, idClient FROM MAQUINA")
+            Assert.Equal({"X100 Eco", "2", "5", "2", "2", "1"}, desat.ItemArray.Select(Function(v) CStr(v)))
             Assert.Empty(m.Texts)
         End Using
     End Sub
@@ -105,9 +112,11 @@ Public Class ZenroRixGestioTests
         End Using
     End Sub
 
-    ' A visit of route 1: saved as new, then shown again, changed and saved over.
+    ' Two new visits of route 1, each added with the navigator (the form numbers it; under Mono
+    ' the navigator stays on the current row, so the user moves to the last), then the first
+    ' shown again, changed and saved over.
     <Fact>
-    Public Sub LiniaRuta_insereix_la_visita_nova_i_actualitza_la_que_hi_es()
+    Public Sub LiniaRuta_insereix_les_visites_noves_i_actualitza_la_que_hi_es()
         Using srv As New TestServer(), m As New MsgBoxCloser()
             srv.Execute("INSERT INTO RUTA (idRuta, idTecnic) VALUES (1, NULL)")
             srv.Execute("INSERT INTO CLIENT (idClient, nom, cognoms) VALUES (7, 'Pere', 'Soler')")
@@ -115,10 +124,15 @@ Public Class ZenroRixGestioTests
             Using f As New LiniaRuta()
                 f.CarregaInicial(1)
                 Mostra(f)
-                Busca(Of TextBox)(f, "IdVisitaTextBox").Text = "1"
-                Busca(Of TextBox)(f, "AvisTextBox").Text = "Fuita"
-                Busca(Of TextBox)(f, "DatavisTextBox").Text = New Date(2024, 3, 5).ToShortDateString()
-                Clica(f, "LINIARUTABindingNavigator", "LINIARUTABindingNavigatorSaveItem")
+                For Each avis In {"Fuita", "Soroll"}
+                    Clica(f, "LINIARUTABindingNavigator", "BindingNavigatorAddNewItem")
+                    Clica(f, "LINIARUTABindingNavigator", "BindingNavigatorMoveLastItem")
+                    Busca(Of ComboBox)(f, "ComboCli").SelectedValue = 7
+                    Busca(Of ComboBox)(f, "ComboMaq").SelectedValue = 9
+                    Busca(Of TextBox)(f, "AvisTextBox").Text = avis
+                    Busca(Of TextBox)(f, "DatavisTextBox").Text = New Date(2024, 3, 5).ToShortDateString()
+                    Clica(f, "LINIARUTABindingNavigator", "LINIARUTABindingNavigatorSaveItem")
+                Next
             End Using
             Using f As New LiniaRuta()
                 f.CarregaInicial(1)
@@ -127,9 +141,9 @@ Public Class ZenroRixGestioTests
                 Busca(Of TextBox)(f, "AvisTextBox").Text = "Revisio"
                 Clica(f, "LINIARUTABindingNavigator", "LINIARUTABindingNavigatorSaveItem")
             End Using
-            Dim desat = Fila(srv, "SELECT idVisita, idClient, idMaquina, avis, datavis FROM LINIARUTA WHERE idRuta = 1")
-            Assert.Equal({"1", "7", "9", "Revisio"}, desat.ItemArray.Take(4).Select(Function(v) CStr(v)))
-            Assert.Equal(New Date(2024, 3, 5), desat(4))
+            Dim desat = srv.Query("SELECT idVisita, idClient, idMaquina, avis, datavis FROM LINIARUTA WHERE idRuta = 1 ORDER BY idVisita").Rows.Cast(Of DataRow)
+            Assert.Equal({"0 7 9 Revisio", "1 7 9 Soroll"}, desat.Select(Function(r) String.Join(" ", r.ItemArray.Take(4))))
+            Assert.All(desat, Sub(r) Assert.Equal(New Date(2024, 3, 5), r(4)))
             Assert.Empty(m.Texts)
         End Using
     End Sub

@@ -607,7 +607,7 @@ Partial Class LiniaRuta
         '
         'AvisatpRadioButton
         '
-        Me.AvisatpRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.LINIARUTABindingSource, "avisatp", True))
+        Me.AvisatpRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.LINIARUTABindingSource, "avisatp", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.AvisatpRadioButton.Location = New System.Drawing.Point(564, 61)
         Me.AvisatpRadioButton.Name = "AvisatpRadioButton"
         Me.AvisatpRadioButton.Size = New System.Drawing.Size(25, 24)

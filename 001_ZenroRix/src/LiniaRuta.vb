@@ -24,6 +24,8 @@ Public Class LiniaRuta
                 Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, _
                 CDate(Me.DatavisTextBox.Text), Me.AvisatpRadioButton.Checked, Nothing)
         End If
+        ' Reload what is stored, so the next new visit is numbered after it.
+        CarregaInicial(idRuta)
     End Sub
 
     Public Sub CarregaInicial(ByVal idRutaN As Integer)

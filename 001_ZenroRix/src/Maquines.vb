@@ -24,8 +24,10 @@ Public Class Maquines
         Me.MAQUINATableAdapter.Update(Me.PCBDDataSet.MAQUINA)
         ' The combos are not bound to MAQUINABindingSource, so their keys reach the row only
         ' through this call, keyed by the matrícula. It runs after Update so the row's bound
-        ' changes are already stored.
+        ' changes are already stored; the reload then gives the rows the stored keys, which the
+        ' next Update compares.
         MAQUINATableAdapter.ActualitzaMaquina(ComboInst.SelectedValue, ComboOper.SelectedValue, ComboTipR.SelectedValue, ComboContr.SelectedValue, ComboCli.SelectedValue, CInt(IdMaquinaTextBox.Text))
+        CarregaTot()
     End Sub
 
     Private Sub Maquines_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

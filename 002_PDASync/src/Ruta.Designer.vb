@@ -27,7 +27,7 @@ Partial Class Ruta
         Me.ColVisita = New System.Windows.Forms.DataGridTextBoxColumn
         Me.ColClient = New System.Windows.Forms.DataGridTextBoxColumn
         Me.ColModel = New System.Windows.Forms.DataGridTextBoxColumn
-        Me.ColAcabat = New System.Windows.Forms.DataGridBoolColumn
+        Me.ColAcabat = New System.Windows.Forms.DataGridTextBoxColumn
         Me.Obrir = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
@@ -93,6 +93,7 @@ Partial Class Ruta
         '
         Me.ColAcabat.HeaderText = "Fet"
         Me.ColAcabat.MappingName = "acabat"
+        Me.ColAcabat.NullText = ""
         Me.ColAcabat.Width = 30
         '
         'Obrir
@@ -129,7 +130,7 @@ Partial Class Ruta
     Friend WithEvents ColVisita As System.Windows.Forms.DataGridTextBoxColumn
     Friend WithEvents ColClient As System.Windows.Forms.DataGridTextBoxColumn
     Friend WithEvents ColModel As System.Windows.Forms.DataGridTextBoxColumn
-    Friend WithEvents ColAcabat As System.Windows.Forms.DataGridBoolColumn
+    Friend WithEvents ColAcabat As System.Windows.Forms.DataGridTextBoxColumn
     Friend WithEvents Obrir As System.Windows.Forms.Button
 End Class
 
