@@ -24,7 +24,8 @@ Public Class LiniaRuta
                 Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, _
                 CDate(Me.DatavisTextBox.Text), Me.AvisatpRadioButton.Checked, Nothing)
         End If
-        ' Reload what is stored, so the next new visit is numbered after it.
+        ' Reload what is stored: the added row has no idRuta, so the next "Agregar nuevo" could not
+        ' commit it; the reload also numbers the next new visit after the stored ones.
         CarregaInicial(idRuta)
     End Sub
 
