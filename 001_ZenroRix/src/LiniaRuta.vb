@@ -81,7 +81,7 @@ Public Class LiniaRuta
 
 
         Catch ex As Exception
-
+            MsgBox("Error al carregar la visita: " + ex.Message)
         End Try
     End Sub
 
