@@ -31,10 +31,17 @@ Public Class LlistatRuta
         dt = Llistat.LlistatRuta(tecnic, data)
         ' An empty result leaves the previous report in the viewer.
         If dt.Rows.Count = 0 Then
+            LListatRutes.Close()
+            LListatRutes.Dispose()
             MsgBox("No existeix cap ruta per aquest Tecnic i aquesta data", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Ruta")
         Else
             LListatRutes.SetDataSource(dt)
+            Dim anterior As ReportDocument = TryCast(CrystalReportViewer1.ReportSource, ReportDocument)
             CrystalReportViewer1.ReportSource = LListatRutes
+            If anterior IsNot Nothing Then
+                anterior.Close()
+                anterior.Dispose()
+            End If
             CrystalReportViewer1.Show()
         End If
     End Sub

@@ -19,6 +19,11 @@ Namespace CrystalDecisions.CrystalReports.Engine
             _dades = dataTable
         End Sub
 
+        ' Lets go of the report's data.
+        Public Sub Close()
+            _dades = Nothing
+        End Sub
+
         ' The data the viewer shows.
         Friend ReadOnly Property Dades() As System.Data.DataTable
             Get
