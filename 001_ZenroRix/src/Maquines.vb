@@ -50,7 +50,8 @@ Public Class Maquines
             ComboOper.DataSource = d
 
         Catch ex As Exception
-
+            ComboOper.DataSource = Nothing
+            MsgBox("Error al carregar operaris: " + ex.Message)
         End Try
     End Sub
 
