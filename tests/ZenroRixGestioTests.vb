@@ -96,7 +96,7 @@ Public Class ZenroRixGestioTests
     End Sub
 
     ' A new route: its row goes in through Update, its technician (a combo outside the binding)
-    ' through UpdateTecnic.
+    ' through UpdateTecnic. A route without one keeps none.
     <Fact>
     Public Sub Rutes_desa_la_ruta_amb_el_seu_tecnic()
         Using srv As New TestServer(), f As New Rutes()
@@ -109,6 +109,16 @@ Public Class ZenroRixGestioTests
             Dim desat = Fila(srv, "SELECT idRuta, idTecnic, data FROM RUTA")
             Assert.Equal({1, 2}, {CInt(desat(0)), CInt(desat(1))})
             Assert.Equal(New Date(2024, 3, 5), desat(2))
+
+            ' Route 2 has no technician: picked after route 1, it shows none and saves none.
+            srv.Execute("INSERT INTO RUTA (idRuta, data) VALUES (2, @p0)", New Date(2024, 3, 6))
+            Using g As New Rutes()
+                Mostra(g)
+                Dim graella = Busca(Of DataGridView)(g, "RUTADataGridView")
+                graella.CurrentCell = graella.Rows(1).Cells(0)
+                Clica(g, "BindingNavigator1", "GuardaRuta")
+            End Using
+            Assert.True(IsDBNull(Fila(srv, "SELECT idTecnic FROM RUTA WHERE idRuta = 2")(0)))
         End Using
     End Sub
 

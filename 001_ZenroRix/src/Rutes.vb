@@ -56,9 +56,16 @@ Public Class Rutes
                 Dim idRu As Integer = CInt(IdRutaTextBox.Text)
 
                 ARutaDataTable = ARutaAdapter.Selecciona(idRu)
-                ' An empty result makes this index throw; the empty catch then leaves the combo's
-                ' earlier selection in place.
-                ComboTec.SelectedValue = ARutaDataTable(0).idTecnic
+                ' An empty result (a new route, not saved yet) makes this index throw; the empty
+                ' catch then leaves the technician chosen for it in place.
+                If ARutaDataTable(0).IsidTecnicNull Then
+                    ' Twice: the first clearing moves the combo's list to its first row, which
+                    ' selects that technician again.
+                    ComboTec.SelectedIndex = -1
+                    ComboTec.SelectedIndex = -1
+                Else
+                    ComboTec.SelectedValue = ARutaDataTable(0).idTecnic
+                End If
 
             End If
         Catch ex As Exception
