@@ -191,6 +191,7 @@ Partial Public Class Config
             rdaOleDbConnectString = llegidor.ReadLine
             UrlInternet = llegidor.ReadLine
             UrlInternetRemot = llegidor.ReadLine
+            llegidor.Close()
 
 
         Else
@@ -206,7 +207,7 @@ Partial Public Class Config
         Dim conn As Boolean = False
 
         ' es desconnecta
-        If ConnMgr.Status.ToString() <> "Connected" Then
+        If ConnMgr.Status.ToString() <> "Connected" OrElse Not connect Then
             Try
                 'Iterate for all possible connections
                 For Each conDest In DIF
