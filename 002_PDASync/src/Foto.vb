@@ -19,6 +19,7 @@ Public Class Foto
     ''' </summary>
     Dim fotofi As Boolean = False
     Dim PantPare As liniaRuta
+    Dim tancant As Boolean = False
 
     Private Sub FerFoto1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FerFoto1.Click
         CanviIcoCamera()
@@ -69,8 +70,9 @@ Public Class Foto
         Imatge.Image.Save(strmStoredImage, ImageFormat.Jpeg)
         Dim bytes As Byte() = strmStoredImage.ToArray()
         Dim sqlString As String = "UPDATE LINIARUTA SET imatge = @imatge WHERE (idRuta = @idRuta) AND (idvisita = @idvisita)"
+        Dim cnn As SqlCeConnection = Nothing
         Try
-            Dim cnn As New SqlCeConnection("Data Source =" & Path.GetDirectoryName(Assembly.GetExecutingAssembly.GetName.CodeBase) & "\BD.sdf;")
+            cnn = New SqlCeConnection("Data Source =" & Path.GetDirectoryName(Assembly.GetExecutingAssembly.GetName.CodeBase) & "\BD.sdf;")
             Dim cmd As SqlCeCommand
             cnn.Open()
             cmd = New SqlCeCommand(sqlString, cnn)
@@ -90,8 +92,25 @@ Public Class Foto
             fotofi = True
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If cnn IsNot Nothing Then cnn.Close()
         End Try
     End Sub
+
+    Private Function LlegeixFoto() As Image
+        Dim cnn As New SqlCeConnection("Data Source =" & Path.GetDirectoryName(Assembly.GetExecutingAssembly.GetName.CodeBase) & "\BD.sdf;")
+        Try
+            cnn.Open()
+            Dim cmd As New SqlCeCommand("SELECT imatge FROM LINIARUTA WHERE (idRuta = @idRuta) AND (idvisita = @idvisita)", cnn)
+            cmd.Parameters.Add("@idRuta", Data.SqlDbType.Int).Value = idRuta
+            cmd.Parameters.Add("@idvisita", Data.SqlDbType.Int).Value = lRuta
+            Dim dades As Object = cmd.ExecuteScalar()
+            If dades Is Nothing OrElse dades Is DBNull.Value Then Return Nothing
+            Return New Bitmap(New MemoryStream(CType(dades, Byte())))
+        Finally
+            cnn.Close()
+        End Try
+    End Function
 
     Public Sub CarregaFoto(ByVal hihafoto As Boolean, ByVal idR As Integer, ByVal lr As Integer, ByRef pare As liniaRuta)
         idRuta = idR
@@ -100,9 +119,8 @@ Public Class Foto
         habgravar(False)
         If hihafoto = True Then
             habesb(True)
-            ' An existing photo is shown from the capture file, not read back from the database
-            ' row.
-            Imatge.Image = New Bitmap("\My Documents\imatge.jpg")
+            ' An existing photo is read back from the database row for this stop.
+            Imatge.Image = LlegeixFoto()
             fotofi = True
         Else
             habesb(False)
@@ -139,6 +157,8 @@ Public Class Foto
     ''' was, so the caller hears only about a stored photo.
     ''' </summary>
     Private Sub Foto_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        If tancant Then Return
+        tancant = True
         If fetfoto = True Then
             If MsgBox("No s'ha guardat la foto, vols guardar-la?", MsgBoxStyle.YesNo, "Foto") = MsgBoxResult.Yes Then
                 GravarFoto(False)
