@@ -33,7 +33,11 @@ Public Class liniaHistorial
 
     Private Sub Foto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Foto.Click
         Dim vFoto As New liniaHistorialFoto
-        Dim root As Bitmap = New Bitmap("\My Documents\imatge.jpg")
+        Dim fs As New FileStream("\My Documents\imatge.jpg", FileMode.Open, FileAccess.Read)
+        Dim dades(CInt(fs.Length) - 1) As Byte
+        fs.Read(dades, 0, dades.Length)
+        fs.Close()
+        Dim root As Bitmap = New Bitmap(New MemoryStream(dades))
         vFoto.CarregaFoto(root)
         vFoto.Show()
     End Sub
