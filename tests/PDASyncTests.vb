@@ -172,10 +172,10 @@ Public Class PDASyncTests
     Public Sub LiniaRuta_valida_grava_i_puja_la_intervencio()
         SyncInicial()
         SyncTecnic7()
+        Dim linia = ObreLinia(0)
         Dim intervencio =
             Function(kmi As String, kmf As String, hi As Integer, hf As Integer) As List(Of String)
                 Using m As New MsgBoxCloser()
-                    Dim linia = ObreLinia(0)
                     Control(Of TextBox)(linia, "TextInter").Text = "Canvi de bomba"
                     Control(Of TextBox)(linia, "Kminici").Text = kmi
                     Control(Of TextBox)(linia, "Kmfi").Text = kmf
@@ -187,16 +187,30 @@ Public Class PDASyncTests
                 End Using
             End Function
 
+        ' A rejected entry is not saved, and the form stays open for the user to put it right,
+        ' also when it is closed with a Yes to saving.
         Assert.Contains("·Els KM no poden contenir caràcters", intervencio("12a", "20", 9, 10)(0))
         Assert.Contains("·KM final no pot ser menor que KM inicials", intervencio("120", "95", 9, 10)(0))
         Assert.Contains("·Hora final no pot ser menor Hora inicial", intervencio("100", "120", 10, 9)(0))
+        Using New MsgBoxCloser(DialogResult.Yes)
+            linia.Close()
+        End Using
+        Assert.False(linia.IsDisposed)
         Assert.True(LiniaLocal(3, 1).IscomentariNull)
 
         Assert.Equal({"Intervenció Gravada." & vbCrLf & "Fes click OK per Sincronitzar", "Sincronització Realitzada"},
                      intervencio("100", "120", 9, 10))
+        Assert.True(linia.IsDisposed)
         Assert.Equal(120, LiniaLocal(3, 1).kmf)
         Dim alServidor = servidor.Query("SELECT comentari, kmi, kmf FROM LINIARUTA WHERE idRuta = 3 AND idVisita = 1").Rows(0)
         Assert.Equal({"Canvi de bomba", "100", "120"}, alServidor.ItemArray.Select(Function(v) CStr(v)))
+
+        ' With the server out of reach the push fails, and the user is told so.
+        linia = ObreLinia(0)
+        servidor.Dispose()
+        Dim avisos = intervencio("100", "130", 9, 10)
+        Assert.Equal(2, avisos.Count)
+        Assert.StartsWith("Error al Sincronitzar", avisos(1))
     End Sub
 
     <Fact>

@@ -18,6 +18,7 @@ Public Class liniaRuta
     Dim lR As Integer
     Dim intmodificat As Boolean = False
     Dim hihafoto As Boolean = False
+    Dim pushfallat As Boolean = False
     Dim rwLR As BDDataSet.LINIARUTARow
 
     Public Sub gravaidR(ByVal idR As Integer)
@@ -164,16 +165,22 @@ Public Class liniaRuta
     End Sub
 
     ''' <summary>
-    ''' Push, disconnect and close run whether or not GravarInt passed ControlErrors. A rejected
-    ''' entry is not saved locally, but the form still syncs and closes.
+    ''' Push, disconnect and close run only when GravarInt passed ControlErrors. A rejected
+    ''' entry is not saved locally, and the form stays open.
     ''' </summary>
     Private Sub Grava_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Grava.Click
+        intmodificat = True
         GravarInt(True)
+        If intmodificat Then
+            Exit Sub
+        End If
         System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
         openConnection(True, "Internet")
         FesPush()
         openConnection(False, "Internet")
-        MsgBox("Sincronització Realitzada", MsgBoxStyle.Information, "Sync")
+        If Not pushfallat Then
+            MsgBox("Sincronització Realitzada", MsgBoxStyle.Information, "Sync")
+        End If
         System.Windows.Forms.Cursor.Current = Cursors.Default
         Me.Close()
     End Sub
@@ -485,11 +492,17 @@ Public Class liniaRuta
         If intmodificat Then
             If MsgBox("S'han modificat les dades, vols guardar-les?", MsgBoxStyle.YesNo, "Intervenció Modificada") = MsgBoxResult.Yes Then
                 GravarInt(False)
+                If intmodificat Then
+                    e.Cancel = True
+                    Exit Sub
+                End If
                 System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
                 openConnection(True, "Internet")
                 FesPush()
                 openConnection(False, "Internet")
-                MsgBox("Sincronització Realitzada", MsgBoxStyle.Information, "Sync")
+                If Not pushfallat Then
+                    MsgBox("Sincronització Realitzada", MsgBoxStyle.Information, "Sync")
+                End If
                 System.Windows.Forms.Cursor.Current = Cursors.Default
                 Me.Close()
             End If
@@ -596,6 +609,7 @@ Public Class liniaRuta
 
         Dim rda As SqlCeRemoteDataAccess = Nothing
 
+        pushfallat = False
         LlegirConfig()
         Try
             rda = New SqlCeRemoteDataAccess
@@ -610,6 +624,8 @@ Public Class liniaRuta
             rda.Push("LINIARUTA", rdaOleDbConnectString, RdaBatchOption.BatchingOn)
 
         Catch ex As SqlCeException
+            pushfallat = True
+            MsgBox("Error al Sincronitzar: " + ex.Message, MsgBoxStyle.Critical, "Sync")
 
         Finally
 
@@ -630,6 +646,7 @@ Public Class liniaRuta
             rdaOleDbConnectString = lecdades.ReadLine()
             UrlInternet = lecdades.ReadLine()
             UrlInternetRemot = lecdades.ReadLine()
+            lecdades.Close()
         Else
             MsgBox("El Fitxer de Configuració no Existeix!", MsgBoxStyle.Critical, "Error Critic")
         End If
@@ -638,7 +655,7 @@ Public Class liniaRuta
     ''' <summary>
     ''' Connects or disconnects the connection-manager destination whose description matches
     ''' connectDesc. Case and surrounding spaces are ignored, so "Internet" matches " INTERNET ".
-    ''' Both actions are skipped when Status already reads "Connected".
+    ''' Connecting is skipped when Status already reads "Connected".
     ''' </summary>
     Public Sub openConnection(ByVal connect As Boolean, ByVal connectDesc As String)
         'Funció que estableix la connexió per GPRS, wifi o posa la pdaPsync offline.
@@ -646,7 +663,7 @@ Public Class liniaRuta
         Dim fail As Boolean = False
         Dim DI As OpenNETCF.Net.DestinationInfo
         DIF = ConnMgr.EnumDestinations
-        If ConnMgr.Status.ToString <> "Connected" Then
+        If (Not connect) OrElse ConnMgr.Status.ToString <> "Connected" Then
             Try
                 For Each DI In DIF
                     If Trim(LCase(DI.Description)) = Trim(LCase(connectDesc)) Then
