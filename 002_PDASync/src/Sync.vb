@@ -168,7 +168,7 @@ Partial Public Class Sync
 
         Dim conn As Boolean = False
 
-        If ConnMgr.Status.ToString() <> "Connected" Then
+        If ConnMgr.Status.ToString() <> "Connected" OrElse Not connect Then
             Try
                 For Each conDest In DIF
                     If Trim(LCase(conDest.Description)) = Trim(LCase(connectDesc)) Then
