@@ -41,7 +41,11 @@ Public Class Foto
             If dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
                 pathfoto = dialog.FileName
                 If pathfoto <> String.Empty Then
-                    Imatge.Image = New Bitmap(pathfoto)
+                    Dim fs As New FileStream(pathfoto, FileMode.Open, FileAccess.Read)
+                    Dim dades(CInt(fs.Length) - 1) As Byte
+                    fs.Read(dades, 0, dades.Length)
+                    fs.Close()
+                    Imatge.Image = New Bitmap(New MemoryStream(dades))
                     Acceptar.Enabled = True
                     fetfoto = True
                 End If
