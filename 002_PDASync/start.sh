@@ -12,8 +12,5 @@ cp -r "$ARREL/002_PDASync/src/bin/Debug/net48/." "$PROGRAMA/"
 cp "$ARREL/002_PDASync/src/Config.txt" "$PROGRAMA/"
 cp "$ARREL/stubs/WindowsMobile/tmail/bin/Debug/net48/tmail.exe" /Windows/tmail.exe
 
-# GDI+ (New Bitmap) does not map paths: a link named literally \My Documents\imatge.jpg in the
-# working folder leads it to the photo.
 cd "$PROGRAMA"
-ln -sfn "/My Documents/imatge.jpg" '\My Documents\imatge.jpg'
 MONO_IOMAP=all exec mono "$PROGRAMA/PDASync.exe"

@@ -26,10 +26,8 @@ Public Class WindowsMobileTests
         End Using
         Dim taula As New BDDataSet.HistorialMaquinaDataTable
         taula.AddHistorialMaquinaRow("Joan", "Puig", New Date(2008, 5, 6), "Avaria", "Canvi de filtre", jpg)
-        ' As the start script lays it out: /My Documents, and the link that lets GDI+ open
-        ' \My Documents\imatge.jpg from the working folder.
+        ' As the start script lays it out: /My Documents.
         Directory.CreateDirectory("/My Documents")
-        Process.Start("ln", "-sfn ""/My Documents/imatge.jpg"" ""\My Documents\imatge.jpg""").WaitForExit()
 
         Using m As New MsgBoxCloser(), historial As New liniaHistorial
             historial.CarregaDades(taula, 0)
