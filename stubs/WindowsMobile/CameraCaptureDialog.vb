@@ -34,8 +34,8 @@ Namespace Microsoft.WindowsMobile.Forms
         Public Function ShowDialog() As DialogResult
             Dim tria As New OpenFileDialog
             tria.Title = Title
-            ' The device writes its folders with \; the file picked must be a path this machine's
-            ' GDI+ can open, so the folder is given with this machine's separator.
+            ' The device writes its folders with \; the file dialog is given the folder with this
+            ' machine's separator.
             tria.InitialDirectory = InitialDirectory.Replace("\"c, IO.Path.DirectorySeparatorChar)
             tria.FileName = DefaultFileName
             tria.Filter = "Imatges|*.jpg;*.jpeg;*.png;*.bmp;*.gif|Tots|*.*"
