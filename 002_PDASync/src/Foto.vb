@@ -101,21 +101,6 @@ Public Class Foto
         End Try
     End Sub
 
-    Private Function LlegeixFoto() As Image
-        Dim cnn As New SqlCeConnection("Data Source =" & Path.GetDirectoryName(Assembly.GetExecutingAssembly.GetName.CodeBase) & "\BD.sdf;")
-        Try
-            cnn.Open()
-            Dim cmd As New SqlCeCommand("SELECT imatge FROM LINIARUTA WHERE (idRuta = @idRuta) AND (idvisita = @idvisita)", cnn)
-            cmd.Parameters.Add("@idRuta", Data.SqlDbType.Int).Value = idRuta
-            cmd.Parameters.Add("@idvisita", Data.SqlDbType.Int).Value = lRuta
-            Dim dades As Object = cmd.ExecuteScalar()
-            If dades Is Nothing OrElse dades Is DBNull.Value Then Return Nothing
-            Return New Bitmap(New MemoryStream(CType(dades, Byte())))
-        Finally
-            cnn.Close()
-        End Try
-    End Function
-
     Public Sub CarregaFoto(ByVal hihafoto As Boolean, ByVal idR As Integer, ByVal lr As Integer, ByRef pare As liniaRuta)
         idRuta = idR
         lRuta = lr
@@ -124,7 +109,10 @@ Public Class Foto
         If hihafoto = True Then
             habesb(True)
             ' An existing photo is read back from the database row for this stop.
-            Imatge.Image = LlegeixFoto()
+            Dim fila As BDDataSet.LINIARUTARow = New BDDataSetTableAdapters.LINIARUTATableAdapter().RetornaLiniaR(lRuta, idRuta)(0)
+            If Not fila.IsimatgeNull Then
+                Imatge.Image = New Bitmap(New MemoryStream(fila.imatge))
+            End If
             fotofi = True
         Else
             habesb(False)
